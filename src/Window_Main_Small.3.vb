@@ -1,0 +1,219 @@
+Partial Public Class Window_Main_Small
+    Inherits System.Windows.Forms.Form
+
+    Private Sub SaveMySettings()
+        My.Settings.Notifications = cb_Notification.Checked
+        My.Settings.Sound = cb_Sound.Checked
+        My.Settings.TopMost = cb_TopMost.Checked
+        Me.TopMost = My.Settings.TopMost
+        My.Settings.AutoToggle = cb_Autotoggle.Checked
+        My.Settings.Autorefresh = cb_Autorefresh.Checked
+        My.Settings.MsgBox = cb_msgbox.Checked
+        My.Settings.Dekkraft_A = TrackBar_Deckkraft_Aktiv.Value
+        My.Settings.Dekkraft_I = TrackBar_Deckkraft_Inaktiv.Value
+        My.Settings.Dekkraft_M = TrackBar_Deckkraft_Minimiert.Value
+        My.Settings.Refreshrate = CByte(TrackBar_Refresh.Value)
+        RefreshDelay_Max = (11 - My.Settings.Refreshrate) * 60
+        My.Settings.Save()
+        If My.Settings.Autorefresh = True Then
+            Timer_RefreshMailbox.Start()
+        End If
+    End Sub
+
+    Private Sub Window_Main_Small_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        CursorInForm.X = MousePosition.X - Me.Location.X
+        CursorInForm.Y = MousePosition.Y - Me.Location.Y
+        AllowMove = True
+        AllowToggle = True
+    End Sub
+
+    Private Sub Window_Main_Small_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover
+        Me.Opacity = My.Settings.Dekkraft_A / 10
+    End Sub
+
+    Private Sub Window_Main_Small_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If AllowMove = True Then
+            AllowToggle = False
+            Position_New = MousePosition - CType(CursorInForm, Size)
+            If Position_New.Y > My.Computer.Screen.WorkingArea.Height - Me.Height Then
+                Position_New.Y = My.Computer.Screen.WorkingArea.Size.Height - Me.Height
+            End If
+            If Position_New.Y < 20 Then
+                Position_New.Y = 0
+            End If
+            If Position_New.X > My.Computer.Screen.WorkingArea.Width - Me.Width - 20 Then
+                Position_New.X = My.Computer.Screen.WorkingArea.Size.Width - Me.Width
+            End If
+            If Position_New.X < 20 Then
+                Position_New.X = 0
+            End If
+            Me.Location = New Point(CType(Position_New, Size))
+        End If
+    End Sub
+
+    Private Sub Window_Main_Small_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+        If AllowToggle = True Then
+        End If
+        AllowMove = False
+    End Sub
+
+    Private Sub Toggle()
+        If Me.Size = New Size(200, 300) Then
+            If Me.Location = New Point(Me.Location.X, My.Computer.Screen.WorkingArea.Height - Me.Height) Then
+                Me.Location = New Point(Me.Location.X, My.Computer.Screen.WorkingArea.Height - Me.MinimumSize.Height)
+            End If
+            Me.Size = MinimumSize
+            ToggleIn = False
+            btn_Toggle.BackgroundImage = My.Resources.arrow_top
+        Else
+            Me.Size = New Size(200, 300)
+            If Me.Location = New Point(Me.Location.X, My.Computer.Screen.WorkingArea.Height - Me.MinimumSize.Height) Then
+                Me.Location = New Point(Me.Location.X, My.Computer.Screen.WorkingArea.Height - Me.Height)
+            End If
+            ToggleIn = True
+            btn_Toggle.BackgroundImage = My.Resources.arrow_bottom
+        End If
+    End Sub
+
+    Private Sub Login()
+        Label_Status.Text = "Anmeldung"
+        Me.Refresh()
+        img_Loading.Visible = True
+        If ConnectionAvailable = True Then
+            WaitFor = "Login"
+            Source_Login_New = My.Resources.Source_Login_Old
+            URL_User = URL_User.Replace("BENUTZERNAME", Username)
+            URL_Contacts = URL_Contacts.Replace("BENUTZERNAME", Username)
+            Source_Login_New = Source_Login_New.Replace("BENUTZERNAME", Username)
+            Source_Login_New = Source_Login_New.Replace("KENNWORT", Password)
+            WebBrowser_Back.DocumentText = Source_Login_New
+        Else
+            MsgBox("Prüfen Sie Ihre Interetverbindung", , "Fehler")
+        End If
+    End Sub
+
+    Private Sub btn_Logout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Logout.Click
+        My.Settings.Autologin = False
+        Logout()
+    End Sub
+
+    Private Sub Logout()
+        My.Forms.Window_Login.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub WaitGetMail()
+        Timer_WaitMail.Start()
+    End Sub
+
+    Private Sub GetMail()
+        Try
+            ListView_Mails.SelectedItems(0).Selected = False
+        Catch ex As Exception
+        End Try
+        WebBrowser_Mailbox.Navigate("http://m.jappy.de/mailbox/mail/" & Mail_ID)
+        WaitGetMail()
+    End Sub
+
+    Private Sub GetMailBox()
+        WaitFor = "Mails"
+        WebBrowser_Mailbox.Navigate("http://m.jappy.de/mailbox")
+    End Sub
+
+    Private Sub ReadMail()
+        Mail_Message = WebBrowser_Mailbox.DocumentText
+        Try
+            If InStr(Mail_Message, My.Resources.MessageStart) = 0 Then
+                WebBrowser_ActiveMail.DocumentText = "<i>Nachricht nicht gefunden</i>"
+            Else
+                Mail_Message = WebBrowser_Mailbox.DocumentText.Substring(InStr(Mail_Message, "message") + 8)
+                Mail_Message = Mail_Message.Remove(InStr(Mail_Message, "</big>") - 1).Replace("<big>", "")
+                WebBrowser_ActiveMail.DocumentText = My.Resources.StartHTML & "<i>" & Mail_Username & "<br />schrieb " & Mail_Time & ":</i><br /><br />" & Mail_Message & My.Resources.EndHTML
+            End If
+        Catch ex As Exception
+            WebBrowser_ActiveMail.DocumentText = "<i>Fehler beim Lesen</i>"
+        End Try
+    End Sub
+
+    Private Sub ReadMailBox()
+        If WaitFor = "Mails" Then
+            Label_Status.Text = "Lese Mailbox"
+            Me.Refresh()
+            WaitFor = "MailsRead"
+            Try
+                My.Computer.FileSystem.WriteAllText(Path_Mails, WebBrowser_Mailbox.DocumentText.Substring(InStr(WebBrowser_Mailbox.DocumentText, "boG2")), False)
+            Catch ex As Exception
+                MsgBox("Schreiben der Mailbox Fehlgeschlagen. Stellen Sie sicher das sich diese Anwendung in einem Verzeichniss ausführen indem Sie schreibberechtigung haben." & Path_Contacts, , "")
+            End Try
+        End If
+        If WaitFor = "MailsRead" Then
+            ListView_Mails.Items.Clear()
+            Dim MailsReader As New System.IO.StreamReader(Path_Mails)
+            Dim Folgemail As Boolean
+            Do While MailsReader.EndOfStream = False
+                Mail_Cur = MailsReader.ReadLine
+                Line_Cur = Mail_Cur
+                If Mail_Cur.Contains("/mailbox/mail/") = True Then
+                    Mail_ID = Mail_Cur.Substring(InStr(Mail_Cur, "/mailbox/mail/") + 13).Remove(8)
+                    If Mail_Cur.Contains("fwB") = True Then
+                        Folgemail = True
+                    Else
+                        Folgemail = False
+                    End If
+                End If
+                If Mail_Cur.Contains("/user/") = True Then
+                    Mail_Username = Mail_Cur.Substring(InStr(Mail_Cur, "/user/") + 5)
+                    Mail_Username = Mail_Username.Remove(InStr(Mail_Username, Chr(34)) - 1)
+                End If
+                If Mail_Cur.Contains(" - ") = True Then
+                    Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, " - ") - 9)
+                    If Folgemail = True Then
+                        ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "On").SubItems.Add(Mail_Time)
+                    Else
+                        ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "Off").SubItems.Add(Mail_Time)
+                    End If
+                Else
+                    If Mail_Cur.Contains("class=" & Chr(34) & "ts") = True Then
+                        Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, "class=" & Chr(34) & "ts") + 11)
+                        Mail_Time = Mail_Time.Remove(InStr(Mail_Time, "</span>") - 1)
+                        If Folgemail = True Then
+                            ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "On").SubItems.Add(Mail_Time)
+                        Else
+                            ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "Off").SubItems.Add(Mail_Time)
+                        End If
+                    End If
+                End If
+            Loop
+            MailsReader.Close()
+            MailsReader.Dispose()
+            Label_LetzterEmpfang.Text = ListView_Mails.Items(0).SubItems(1).Text
+            Label_LetzterAbsender.Text = ListView_Mails.Items(0).Text
+            Label_Status.Text = "Aktiv"
+        End If
+    End Sub
+
+    Private Sub GetContacts()
+        WaitFor = "Contacts"
+        WebBrowser_Back.Navigate(URL_Contacts)
+    End Sub
+
+    Private Sub GetUserData()
+    End Sub
+
+    Private Sub HideAllPanels()
+        Panel_Home.Hide()
+        Panel_Mailbox.Hide()
+        Panel_Contacts.Hide()
+        Panel_Settings.Hide()
+        Panel_NewMail.Hide()
+    End Sub
+
+    Private Sub WebBrowser_Main_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser_Main.DocumentCompleted
+        If WebBrowser_Main.DocumentText.Contains("registrieren") Then
+            MsgBox("Sie wurden ausgelogt. Melden Sie sich erneut an und vermeiden Sie das aufrufen von Jappy.de im Browser.", MsgBoxStyle.Information, "Jappy - Offline")
+            Logout()
+        ElseIf WebBrowser_Main.DocumentText.Contains("mailSubmit") Then
+            WebBrowser_Main.Document.GetElementById("mailSubmit").InvokeMember("click")
+        End If
+    End Sub
+End Class
