@@ -1,6 +1,22 @@
 Partial Public Class Window_Main_Small
     Inherits System.Windows.Forms.Form
 
+    Private Sub Window_Main_Small_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        For Each Panel_Cur As Panel In New Panel() {Panel_Mailbox, Panel_NewMail, Panel_Contacts, Panel_Settings}
+            Panel_Cur.Location = Panel_Home.Location
+        Next
+        HideAllPanels()
+        Panel_Home.Show()
+        Me.Size = New Size(200, 300)
+        Path_Mails = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Mails.txt")
+        Path_Contacts = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Contacts.txt")
+        LoadMySettings()
+        Login()
+        If My.Settings.Autorefresh = True Then
+            Timer_RefreshMailbox.Start()
+        End If
+    End Sub
+
     Private Sub SaveMySettings()
         My.Settings.Notifications = cb_Notification.Checked
         My.Settings.Sound = cb_Sound.Checked
