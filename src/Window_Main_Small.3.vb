@@ -8,6 +8,8 @@ Partial Public Class Window_Main_Small
         HideAllPanels()
         Panel_Home.Show()
         Me.Size = New Size(200, 300)
+        Progressbar_RefreshToolbar.Maximum = 600
+        ListView_Mails.ContextMenuStrip = ContextMenuStrip_Mail
         Path_Mails = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Mails.txt")
         Path_Contacts = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Contacts.txt")
         LoadMySettings()
@@ -79,10 +81,12 @@ Partial Public Class Window_Main_Small
                 Me.Location = New Point(Me.Location.X, My.Computer.Screen.WorkingArea.Height - Me.MinimumSize.Height)
             End If
             Me.Size = MinimumSize
+            Me.Opacity = My.Settings.Dekkraft_M / 10
             ToggleIn = False
             btn_Toggle.BackgroundImage = My.Resources.arrow_top
         Else
             Me.Size = New Size(200, 300)
+            Me.Opacity = My.Settings.Dekkraft_A / 10
             If Me.Location = New Point(Me.Location.X, My.Computer.Screen.WorkingArea.Height - Me.MinimumSize.Height) Then
                 Me.Location = New Point(Me.Location.X, My.Computer.Screen.WorkingArea.Height - Me.Height)
             End If
@@ -214,6 +218,148 @@ Partial Public Class Window_Main_Small
     End Sub
 
     Private Sub GetUserData()
+        WaitFor = "User"
+        WebBrowser_Back.Navigate(URL_User)
+    End Sub
+
+    Private Function ReadValue(ByVal Source As String, ByVal Before As String, ByVal After As String) As String
+        If InStr(Source, Before) = 0 Then Return ""
+        Source = Source.Substring(InStr(Source, Before) + Before.Length - 1)
+        Return Source.Remove(InStr(Source, After) - 1)
+    End Function
+
+    Private Sub ReadUserData()
+        Dim Source As String = WebBrowser_Back.DocumentText
+        User_Grade = ReadValue(Source, "class=" & Chr(34) & "grade" & Chr(34) & ">", "</span>")
+        User_Friends = ReadValue(Source, "class=" & Chr(34) & "friends" & Chr(34) & ">", "</span>")
+        User_Cur = ReadValue(Source, "class=" & Chr(34) & "online" & Chr(34) & ">", "</span>")
+        User_PicUrl = ReadValue(Source, "class=" & Chr(34) & "pic" & Chr(34) & " src=" & Chr(34), Chr(34))
+        Label_Rang.Text = "Rang: " & User_Grade
+        Label_Friends.Text = "Freunde: " & User_Friends
+        Label_Online.Text = "Online: " & User_Cur
+        Try
+            Img_Userpicture.Load(User_PicUrl)
+            Label_Profilbild.Hide()
+        Catch ex As Exception
+            Label_Profilbild.Show()
+        End Try
+    End Sub
+
+    Private Sub ReadContacts()
+        Label_Status.Text = "Lese Kontakte"
+        Me.Refresh()
+        My.Computer.FileSystem.WriteAllText(Path_Contacts, WebBrowser_Back.DocumentText, False)
+        For Each Listbox_Cur As ListBox In New ListBox() {Listbox_Contacts_All, Listbox_Contacts_Online, Listbox_Contacts_Offline, Listbox_Contacts_Male, Listbox_Contacts_Female}
+            Listbox_Cur.Items.Clear()
+        Next
+        Dim ContactsReader As New System.IO.StreamReader(Path_Contacts)
+        Do While ContactsReader.EndOfStream = False
+            Line_Cur = ContactsReader.ReadLine
+            If Line_Cur.Contains("/user/") = True Then
+                Contact_Cur = Line_Cur.Substring(InStr(Line_Cur, "/user/") + 5)
+                Contact_Cur = Contact_Cur.Remove(InStr(Contact_Cur, Chr(34)) - 1)
+                Listbox_Contacts_All.Items.Add(Contact_Cur)
+                If Line_Cur.Contains("class=" & Chr(34) & "on ") Then
+                    Listbox_Contacts_Online.Items.Add(Contact_Cur)
+                Else
+                    Listbox_Contacts_Offline.Items.Add(Contact_Cur)
+                End If
+                If Line_Cur.Contains(" m" & Chr(34)) Then
+                    Listbox_Contacts_Male.Items.Add(Contact_Cur)
+                Else
+                    Listbox_Contacts_Female.Items.Add(Contact_Cur)
+                End If
+                If cb_Empfänger.Items.Contains(Contact_Cur) = False Then cb_Empfänger.Items.Add(Contact_Cur)
+            End If
+        Loop
+        ContactsReader.Close()
+        ContactsReader.Dispose()
+        Label_B_Contacts.Text = CStr(Listbox_Contacts_Online.Items.Count)
+        ComboBox_Kontakte_SelectedIndexChanged(ComboBox_Kontakte, EventArgs.Empty)
+    End Sub
+
+    'Anmeldung, dann Benutzerdaten, Kontakte und Mailbox nacheinander: WaitFor gilt für beide Browser.
+    Private Sub WebBrowser_Back_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser_Back.DocumentCompleted
+        Refreshed = 600
+        If WaitFor = "Login" Then
+            If WebBrowser_Back.DocumentText.Contains("loginSubmit") Then
+                WebBrowser_Back.Document.GetElementById("loginSubmit").InvokeMember("click")
+            ElseIf WebBrowser_Back.DocumentText.Contains("registrieren") Then
+                MsgBox("Benutzername oder Passwort falsch.", MsgBoxStyle.Exclamation, "Anmeldung")
+                Logout()
+            Else
+                LogedIn = True
+                Label_Status.Text = "Angemeldet"
+                OnlineSince = 0
+                Timer_Refresh.Start()
+                GetUserData()
+            End If
+        ElseIf WaitFor = "User" Then
+            ReadUserData()
+            GetContacts()
+        ElseIf WaitFor = "Contacts" Then
+            ReadContacts()
+            GetMailBox()
+        End If
+    End Sub
+
+    Private Sub WebBrowser_Mailbox_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser_Mailbox.DocumentCompleted
+        Refreshed = 600
+        If WaitFor = "Mails" Then
+            ReadMailBox()
+            Dim Unread As Integer = 0
+            For Each Mail_Item As ListViewItem In ListView_Mails.Items
+                If Mail_Item.ImageKey = "On" Then Unread += 1
+            Next
+            'Die erste Abfrage nach der Anmeldung setzt nur den Zähler.
+            If UnreadMessages <> "" AndAlso Unread > CInt(UnreadMessages) Then NewMailNotice()
+            UnreadMessages = CStr(Unread)
+            Label_UnreadMails.Text = UnreadMessages
+            Label_B_Mails.Text = UnreadMessages
+            Label_LastRefresh.Text = Now.ToShortTimeString
+            img_Loading.Hide()
+        End If
+    End Sub
+
+    Private Sub NewMailNotice()
+        If cb_Sound.Checked = True Then
+            System.Media.SystemSounds.Asterisk.Play()
+        End If
+        If cb_Notification.Checked = True AndAlso ToggleIn = False Then
+            Toggle()
+        End If
+        If cb_msgbox.Checked = True Then
+            MsgBox("Sie haben eine neue Nachricht.", MsgBoxStyle.Information, "Neue Nachricht")
+        End If
+    End Sub
+
+    Private Sub Timer_WaitMail_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_WaitMail.Tick
+        If WebBrowser_Mailbox.ReadyState = WebBrowserReadyState.Complete AndAlso WebBrowser_Mailbox.Url IsNot Nothing AndAlso WebBrowser_Mailbox.Url.ToString.EndsWith(Mail_ID) Then
+            Timer_WaitMail.Stop()
+            ReadMail()
+        End If
+    End Sub
+
+    Private Sub Timer_Refresh_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_Refresh.Tick
+        OnlineSince += 1
+        Label_OnlineSince.Text = CStr(OnlineSince \ 60) & " Min."
+        Refreshed -= 1
+        Progressbar_RefreshToolbar.Value = Math.Max(Refreshed, 0)
+        If Refreshed <= 0 Then
+            Timer_Refresh.Stop()
+            Logout()
+        End If
+    End Sub
+
+    Private Sub Timer_RefreshMailbox_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_RefreshMailbox.Tick
+        If My.Settings.Autorefresh = False Then
+            Timer_RefreshMailbox.Stop()
+            Exit Sub
+        End If
+        RefreshDelay_Cur += 1
+        If RefreshDelay_Cur >= RefreshDelay_Max Then
+            btn_Refresh_Click(btn_Refresh, EventArgs.Empty)
+        End If
     End Sub
 
     Private Sub HideAllPanels()

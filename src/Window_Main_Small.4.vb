@@ -6,8 +6,68 @@ Partial Public Class Window_Main_Small
     Private Sub btn_Contacts_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Contacts.MouseLeave
 
     End Sub
+    Private Sub btn_Contacts_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Contacts.MouseHover
+    End Sub
+    Private Sub btn_Home_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Home.MouseHover
+    End Sub
+    Private Sub btn_Home_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Home.MouseLeave
+    End Sub
+    Private Sub btn_Mail_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Mail.MouseHover
+    End Sub
+    Private Sub btn_Mail_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Mail.MouseLeave
+    End Sub
+    Private Sub btn_Close_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Close.MouseHover
+    End Sub
+    Private Sub btn_Close_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Close.MouseLeave
+    End Sub
+    Private Sub btn_Minimize_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Minimize.MouseHover
+    End Sub
+    Private Sub btn_Minimize_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Minimize.MouseLeave
+    End Sub
 
 #End Region
+
+    Private Sub ShowPanel(ByVal Panel_Cur As Panel)
+        If ToggleIn = False Then
+            Toggle() 'Menu ausfahren
+        End If
+        HideAllPanels()
+        Panel_Cur.Show()
+    End Sub
+    Private Sub btn_Home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Home.Click
+        ShowPanel(Panel_Home)
+    End Sub
+    Private Sub btn_Mail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Mail.Click
+        ShowPanel(Panel_Mailbox)
+    End Sub
+    Private Sub btn_Contacts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Contacts.Click
+        ShowPanel(Panel_Contacts)
+    End Sub
+    Private Sub btn_Toggle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Toggle.Click
+        Toggle()
+    End Sub
+    Private Sub btn_Minimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Minimize.Click
+        If ToggleIn = True Then
+            Toggle()
+        End If
+    End Sub
+    Private Sub btn_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Close.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Window_Main_Small_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If ToggleIn = True Then
+            Me.Opacity = My.Settings.Dekkraft_A / 10
+        End If
+    End Sub
+    Private Sub Window_Main_Small_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+        If My.Settings.AutoToggle = True AndAlso ToggleIn = True Then
+            Toggle()
+        End If
+        If ToggleIn = True Then
+            Me.Opacity = My.Settings.Dekkraft_I / 10
+        End If
+    End Sub
 
     Private Sub btn_Settings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Settings.Click
         ' Settings only expands the menu; an already expanded menu is left open.
@@ -276,6 +336,26 @@ Partial Public Class Window_Main_Small
         Catch ex As Exception
             'nachricht resetten führt, beim lisview zu diesem event, hier schutz vor exception
         End Try
+    End Sub
+
+    Private Sub AntwortenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AntwortenToolStripMenuItem.Click
+        If ListView_Mails.FocusedItem Is Nothing Then Exit Sub
+        Mail_Username = ListView_Mails.FocusedItem.Text
+        btn_M_NewMail_Click(sender, e)
+    End Sub
+
+    Private Sub LesenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LesenToolStripMenuItem.Click
+        If ListView_Mails.FocusedItem Is Nothing Then Exit Sub
+        ListView_Mails.FocusedItem.Selected = False
+        ListView_Mails.FocusedItem.Selected = True
+    End Sub
+
+    Private Sub GelesenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GelesenToolStripMenuItem1.Click
+        If ListView_Mails.FocusedItem IsNot Nothing Then ListView_Mails.FocusedItem.ImageKey = "Grey"
+    End Sub
+
+    Private Sub UngelesenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UngelesenToolStripMenuItem.Click
+        If ListView_Mails.FocusedItem IsNot Nothing Then ListView_Mails.FocusedItem.ImageKey = "On"
     End Sub
 
 #End Region

@@ -58,7 +58,7 @@ Public Class EngineProxy
         Dim Call_Cur As IMethodCallMessage = CType(msg, IMethodCallMessage)
         Try
             Dim Result As Object = Nothing
-            If TypeOf Call_Cur.MethodBase Is ConstructorInfo Then
+            If TypeOf msg Is Activation.IConstructionCallMessage Then
                 Return Services.EnterpriseServicesHelper.CreateConstructionReturnMessage(CType(msg, Activation.IConstructionCallMessage), CType(GetTransparentProxy(), MarshalByRefObject))
             ElseIf Call_Cur.MethodName.StartsWith("add_") Then
                 Engine_Cur.Handlers(Call_Cur.MethodName.Substring(4)) = [Delegate].Combine(Engine_Cur.Handler(Call_Cur.MethodName.Substring(4)), CType(Call_Cur.Args(0), [Delegate]))
@@ -210,6 +210,10 @@ Public Class Engine
     End Sub
     Public Sub [Stop]() Implements INavigation.Stop
     End Sub
+    Public Sub Reload() Implements INavigation.Reload
+    End Sub
+    Public Sub Reload(ByVal [option] As ReloadOption) Implements INavigation.Reload
+    End Sub
 
     'Not reached by the program: a plain engine has none of this.
     Public ReadOnly Property Navigation_CanGoBack() As Boolean Implements INavigation.CanGoBack
@@ -241,12 +245,6 @@ Public Class Engine
     End Sub
     Public Sub Navigation_Home() Implements INavigation.Home
         Throw New NotSupportedException("INavigation.Home")
-    End Sub
-    Public Sub Navigation_Reload() Implements INavigation.Reload
-        Throw New NotSupportedException("INavigation.Reload")
-    End Sub
-    Public Sub Navigation_Reload(ByVal [option] As ReloadOption) Implements INavigation.Reload
-        Throw New NotSupportedException("INavigation.Reload")
     End Sub
 End Class
 
