@@ -318,10 +318,7 @@ Partial Public Class Window_Main_Small
             ' and the Catch below leaves everything as it was.
             Dim SelectedItem As Integer = ListView_Mails.SelectedItems.Item(0).Index
             Mail_ID = ListView_Mails.Items(SelectedItem).Name
-            ' A ListViewItem's ToString has the form "ListViewItem: {text}", so stripping the
-            ' prefix and the closing brace leaves the item text: "ListViewItem: {abc}" becomes
-            ' "abc".
-            Mail_Username = ListView_Mails.Items(SelectedItem).ToString.Replace("ListViewItem: {", "").Replace("}", "")
+            Mail_Username = ListView_Mails.Items(SelectedItem).Text
             Mail_Time = ListView_Mails.Items(SelectedItem).SubItems.Item(1).Text
 
             ' Entries without a Name key carry no mail id, so nothing is loaded for them.
