@@ -71,11 +71,7 @@ Partial Public Class Window_Main_Small
 
     Private Sub btn_Settings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Settings.Click
         ' Settings only expands the menu; an already expanded menu is left open.
-        If ToggleIn = False Then
-            Toggle() 'Menu ausfahren
-        End If
-        HideAllPanels()
-        Panel_Settings.Show()
+        ShowPanel(Panel_Settings)
         ' Maroon marks settings as not yet saved; btn_Save_Click turns it back to black.
         btn_Save.ForeColor = Color.Maroon
     End Sub
