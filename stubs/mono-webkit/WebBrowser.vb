@@ -109,8 +109,21 @@ Public Class Engine
         Context = If(SynchronizationContext.Current, New WindowsFormsSynchronizationContext())
         View = New Label With {.Dock = DockStyle.Fill, .AutoSize = False, .BackColor = Drawing.Color.White}
         Control.FromHandle(handle).Controls.Add(View)
+        AddHandler Control.FromHandle(handle).VisibleChanged, AddressOf Host_VisibleChanged
         Return True
     End Function
+
+    'Mono makes the control's window before it has a parent and leaves one that is hidden then under its parking
+    'window; taking it out of its parent and putting it back at the same place, the first time it shows, moves it in.
+    Private Sub Host_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Host As Control = CType(sender, Control)
+        If Not Host.Visible OrElse Host.Parent Is Nothing OrElse Not Host.Parent.IsHandleCreated Then Return
+        RemoveHandler Host.VisibleChanged, AddressOf Host_VisibleChanged
+        Dim Parent As Control = Host.Parent, Index As Integer = Parent.Controls.GetChildIndex(Host)
+        Parent.Controls.Remove(Host)
+        Parent.Controls.Add(Host)
+        Parent.Controls.SetChildIndex(Host, Index)
+    End Sub
 
     Public ReadOnly Property Initialized() As Boolean
         Get

@@ -11,6 +11,7 @@ Public Class MailTests
         WaitUntil(Function() Main.WebBrowser_ActiveMail.DocumentText.Contains("kommst du morgen?[/b]"))
         Assert.That(Main.WebBrowser_ActiveMail.DocumentText, Does.Contain("<i>ben<br />schrieb 15.12.2026 18:05:</i>"))
         Assert.That(Main.WebBrowser_ActiveMail.Visible And Main.btn_M_Back.Visible, [Is].True)
+        Assert.That(Main.WebBrowser_ActiveMail.PointToScreen(Point.Empty), [Is].EqualTo(Main.Panel_Mailbox.PointToScreen(Main.WebBrowser_ActiveMail.Location)), "shown inside its panel")
         Click(Main, "btn_M_Back_Click")
         Assert.That(Main.WebBrowser_ActiveMail.Visible, [Is].False)
         Click(Main, "btn_Refresh_Click")
