@@ -306,13 +306,16 @@ Partial Public Class Window_Main_Small
     Private Sub WebBrowser_Mailbox_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser_Mailbox.DocumentCompleted
         Refreshed = 600
         If WaitFor = "Mails" Then
+            Dim Known As List(Of String) = ListView_Mails.Items.Cast(Of ListViewItem)().Select(Function(Mail_Item) Mail_Item.Name).ToList()
             ReadMailBox()
             Dim Unread As Integer = 0
+            Dim NewMail As Boolean = False
             For Each Mail_Item As ListViewItem In ListView_Mails.Items
                 If Mail_Item.ImageKey = "On" Then Unread += 1
+                If Mail_Item.ImageKey = "On" AndAlso Not Known.Contains(Mail_Item.Name) Then NewMail = True
             Next
-            'Die erste Abfrage nach der Anmeldung setzt nur den Zähler.
-            If UnreadMessages <> "" AndAlso Unread > CInt(UnreadMessages) Then NewMailNotice()
+            'Neu ist eine ungelesene Mail, die die Liste vorher nicht hatte; die erste Abfrage nach der Anmeldung setzt nur den Zähler.
+            If UnreadMessages <> "" AndAlso NewMail Then NewMailNotice()
             UnreadMessages = CStr(Unread)
             Label_UnreadMails.Text = UnreadMessages
             Label_B_Mails.Text = UnreadMessages

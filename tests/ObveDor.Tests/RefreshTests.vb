@@ -29,6 +29,21 @@ Public Class RefreshTests
         Assert.That(Dialogs, [Is].EqualTo({"Neue Nachricht"}))
     End Sub
 
+    <Test> Public Sub ANewMail_IsToldAfterAMailWasRead_AndARefreshWithoutOneTellsNothing()
+        Dim Main As Window_Main_Small = SignIn("anna", "geheim")
+        Click(Main, "btn_Mail_Click")
+        Main.ListView_Mails.Items("a1b2c3d4").Selected = True
+        WaitUntil(Function() Main.WebBrowser_ActiveMail.DocumentText.Contains("kommst du morgen?"))
+        SendAs("ben", "passwort", "anna", "Neu!")
+        Click(Main, "btn_Refresh_Click")
+        WaitUntil(Function() Main.ListView_Mails.Items.Count = 3)
+        Assert.That(Main.Label_B_Mails.Text & " " & String.Join(",", Dialogs), [Is].EqualTo("1 Neue Nachricht"))
+        Main.Label_LastRefresh.Text = ""
+        Click(Main, "btn_Refresh_Click")
+        WaitUntil(Function() Main.Label_LastRefresh.Text <> "")
+        Assert.That(Dialogs, [Is].EqualTo({"Neue Nachricht"}))
+    End Sub
+
     <Test> Public Sub TheRefreshTimer_ReadsTheMailboxAtItsDelay_WithoutAMessageBoxWhenThatIsOff()
         Global.ObveDor.My.MySettings.Default.Autorefresh = True
         Global.ObveDor.My.MySettings.Default.MsgBox = False
