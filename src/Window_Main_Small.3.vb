@@ -311,8 +311,10 @@ Partial Public Class Window_Main_Small
             Dim Unread As Integer = 0
             Dim NewMail As Boolean = False
             For Each Mail_Item As ListViewItem In ListView_Mails.Items
-                If Mail_Item.ImageKey = "On" Then Unread += 1
-                If Mail_Item.ImageKey = "On" AndAlso Not Known.Contains(Mail_Item.Name) Then NewMail = True
+                If Mail_Item.ImageKey = "On" Then
+                    Unread += 1
+                    If Not Known.Contains(Mail_Item.Name) Then NewMail = True
+                End If
             Next
             'Neu ist eine ungelesene Mail, die die Liste vorher nicht hatte; die erste Abfrage nach der Anmeldung setzt nur den Zähler.
             If UnreadMessages <> "" AndAlso NewMail Then NewMailNotice()
