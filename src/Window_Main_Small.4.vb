@@ -218,7 +218,7 @@ Partial Public Class Window_Main_Small
             tb_Nachricht.SelectedText = "[b][/b]"
         Else
             Selected_Cur = tb_Nachricht.SelectedText
-            tb_Nachricht.Text = Nachricht.Replace(Selected_Cur, "[b]" & Selected_Cur & "[/b]")
+            tb_Nachricht.SelectedText = "[b]" & Selected_Cur & "[/b]"
         End If
         tb_Nachricht.Focus()
     End Sub
@@ -228,7 +228,7 @@ Partial Public Class Window_Main_Small
             tb_Nachricht.SelectedText = "[u][/u]"
         Else
             Selected_Cur = tb_Nachricht.SelectedText
-            tb_Nachricht.Text = Nachricht.Replace(Selected_Cur, "[u]" & Selected_Cur & "[/u]")
+            tb_Nachricht.SelectedText = "[u]" & Selected_Cur & "[/u]"
         End If
         tb_Nachricht.Focus()
     End Sub
@@ -238,7 +238,7 @@ Partial Public Class Window_Main_Small
             tb_Nachricht.SelectedText = "[i][/i]"
         Else
             Selected_Cur = tb_Nachricht.SelectedText
-            tb_Nachricht.Text = Nachricht.Replace(Selected_Cur, "[i]" & Selected_Cur & "[/i]")
+            tb_Nachricht.SelectedText = "[i]" & Selected_Cur & "[/i]"
         End If
         tb_Nachricht.Focus()
     End Sub
@@ -248,7 +248,7 @@ Partial Public Class Window_Main_Small
             tb_Nachricht.SelectedText = "[quote][/quote]"
         Else
             Selected_Cur = tb_Nachricht.SelectedText
-            tb_Nachricht.Text = Nachricht.Replace(Selected_Cur, "[quote]" & Selected_Cur & "[/quote]")
+            tb_Nachricht.SelectedText = "[quote]" & Selected_Cur & "[/quote]"
         End If
         tb_Nachricht.Focus()
     End Sub
@@ -276,7 +276,7 @@ Partial Public Class Window_Main_Small
             tb_Nachricht.SelectedText = "[list][/list]"
         Else
             Selected_Cur = tb_Nachricht.SelectedText
-            tb_Nachricht.Text = Nachricht.Replace(Selected_Cur, "[list]" & Selected_Cur & "[/list]")
+            tb_Nachricht.SelectedText = "[list]" & Selected_Cur & "[/list]"
         End If
         tb_Nachricht.Focus()
     End Sub
@@ -286,7 +286,7 @@ Partial Public Class Window_Main_Small
             tb_Nachricht.SelectedText = "[center][/center]"
         Else
             Selected_Cur = tb_Nachricht.SelectedText
-            tb_Nachricht.Text = Nachricht.Replace(Selected_Cur, "[center]" & Selected_Cur & "[/center]")
+            tb_Nachricht.SelectedText = "[center]" & Selected_Cur & "[/center]"
         End If
         tb_Nachricht.Focus()
     End Sub

@@ -42,13 +42,16 @@ Public Class MailTests
 
     <Test> Public Sub FormatButtons_WrapTheSelection_OrInsertAnEmptyPair_AndTheLinkPanelInserts()
         Dim Main As Window_Main_Small = SignIn("anna", "geheim")
-        Main.tb_Nachricht.Text = "Hallo Welt"
-        Main.tb_Nachricht.Select(6, 4)
-        Click(Main, "btn_M_Fett_Click")
-        Assert.That(Main.tb_Nachricht.Text, [Is].EqualTo("Hallo [b]Welt[/b]"))
+        'Only the selected word is wrapped, not the same word elsewhere in the text.
+        For Each Button_Tag As String() In {New String() {"btn_M_Fett_Click", "b"}, New String() {"btn_M_Unterstrichen_Click", "u"}, New String() {"btn_M_Kursiv_Click", "i"}, New String() {"btn_M_Zitat_Click", "quote"}, New String() {"btn_M_List_Click", "list"}, New String() {"btn_M_Center_Click", "center"}}
+            Main.tb_Nachricht.Text = "Hallo Welt, Welt"
+            Main.tb_Nachricht.Select(12, 4)
+            Click(Main, Button_Tag(0))
+            Assert.That(Main.tb_Nachricht.Text, [Is].EqualTo("Hallo Welt, [" & Button_Tag(1) & "]Welt[/" & Button_Tag(1) & "]"), Button_Tag(0))
+        Next
         Main.tb_Nachricht.Select(0, 0)
         Click(Main, "btn_M_Kursiv_Click")
-        Assert.That(Main.tb_Nachricht.Text, [Is].EqualTo("[i][/i]Hallo [b]Welt[/b]"))
+        Assert.That(Main.tb_Nachricht.Text, [Is].EqualTo("[i][/i]Hallo Welt, [center]Welt[/center]"))
         Main.tb_Nachricht.Text = "Hallo "
         Main.tb_Nachricht.Select(6, 0)
         Click(Main, "btn_M_Bild_Click")
