@@ -206,8 +206,10 @@ Partial Public Class Window_Main_Small
             Loop
             MailsReader.Close()
             MailsReader.Dispose()
-            Label_LetzterEmpfang.Text = ListView_Mails.Items(0).SubItems(1).Text
-            Label_LetzterAbsender.Text = ListView_Mails.Items(0).Text
+            If ListView_Mails.Items.Count > 0 Then
+                Label_LetzterEmpfang.Text = ListView_Mails.Items(0).SubItems(1).Text
+                Label_LetzterAbsender.Text = ListView_Mails.Items(0).Text
+            End If
             Label_Status.Text = "Aktiv"
         End If
     End Sub

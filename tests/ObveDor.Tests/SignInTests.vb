@@ -34,6 +34,11 @@ Public Class SignInTests
         Assert.That(Shown, [Is].EqualTo({"a1b2c3d4 ben 15.12.2026 18:05 On", "e5f6a7b8 clara 14.12.2026 09:30 Off"}))
     End Sub
 
+    <Test> Public Sub AnEmptyMailbox_StillFinishesTheSignIn()
+        Dim Main As Window_Main_Small = SignIn("emil", "emil1")
+        Assert.That(Main.ListView_Mails.Items.Count & " " & Main.Label_B_Mails.Text & " " & Main.Label_LetzterAbsender.Text, [Is].EqualTo("0 0 n.a."))
+    End Sub
+
     <Test> Public Sub WrongPassword_BringsTheLoginWindowBack()
         Dim Main As Window_Main_Small = SignIn("anna", "falsch")
         Assert.That(Dialogs.Count, [Is].EqualTo(1))
