@@ -170,42 +170,45 @@ Partial Public Class Window_Main_Small
             ListView_Mails.Items.Clear()
             Dim MailsReader As New System.IO.StreamReader(Path_Mails)
             Dim Folgemail As Boolean
-            Do While MailsReader.EndOfStream = False
-                Mail_Cur = MailsReader.ReadLine
-                Line_Cur = Mail_Cur
-                If Mail_Cur.Contains("/mailbox/mail/") = True Then
-                    Mail_ID = Mail_Cur.Substring(InStr(Mail_Cur, "/mailbox/mail/") + 13).Remove(8)
-                    If Mail_Cur.Contains("fwB") = True Then
-                        Folgemail = True
-                    Else
-                        Folgemail = False
+            Try
+                Do While MailsReader.EndOfStream = False
+                    Mail_Cur = MailsReader.ReadLine
+                    Line_Cur = Mail_Cur
+                    If Mail_Cur.Contains("/mailbox/mail/") = True Then
+                        Mail_ID = Mail_Cur.Substring(InStr(Mail_Cur, "/mailbox/mail/") + 13).Remove(8)
+                        If Mail_Cur.Contains("fwB") = True Then
+                            Folgemail = True
+                        Else
+                            Folgemail = False
+                        End If
                     End If
-                End If
-                If Mail_Cur.Contains("/user/") = True Then
-                    Mail_Username = Mail_Cur.Substring(InStr(Mail_Cur, "/user/") + 5)
-                    Mail_Username = Mail_Username.Remove(InStr(Mail_Username, Chr(34)) - 1)
-                End If
-                If Mail_Cur.Contains(" - ") = True Then
-                    Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, " - ") - 9)
-                    If Folgemail = True Then
-                        ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "On").SubItems.Add(Mail_Time)
-                    Else
-                        ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "Off").SubItems.Add(Mail_Time)
+                    If Mail_Cur.Contains("/user/") = True Then
+                        Mail_Username = Mail_Cur.Substring(InStr(Mail_Cur, "/user/") + 5)
+                        Mail_Username = Mail_Username.Remove(InStr(Mail_Username, Chr(34)) - 1)
                     End If
-                Else
-                    If Mail_Cur.Contains("class=" & Chr(34) & "ts") = True Then
-                        Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, "class=" & Chr(34) & "ts") + 11)
-                        Mail_Time = Mail_Time.Remove(InStr(Mail_Time, "</span>") - 1)
+                    If Mail_Cur.Contains(" - ") = True Then
+                        Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, " - ") - 9)
                         If Folgemail = True Then
                             ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "On").SubItems.Add(Mail_Time)
                         Else
                             ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "Off").SubItems.Add(Mail_Time)
                         End If
+                    Else
+                        If Mail_Cur.Contains("class=" & Chr(34) & "ts") = True Then
+                            Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, "class=" & Chr(34) & "ts") + 11)
+                            Mail_Time = Mail_Time.Remove(InStr(Mail_Time, "</span>") - 1)
+                            If Folgemail = True Then
+                                ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "On").SubItems.Add(Mail_Time)
+                            Else
+                                ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "Off").SubItems.Add(Mail_Time)
+                            End If
+                        End If
                     End If
-                End If
-            Loop
-            MailsReader.Close()
-            MailsReader.Dispose()
+                Loop
+            Finally
+                MailsReader.Close()
+                MailsReader.Dispose()
+            End Try
             If ListView_Mails.Items.Count > 0 Then
                 Label_LetzterEmpfang.Text = ListView_Mails.Items(0).SubItems(1).Text
                 Label_LetzterAbsender.Text = ListView_Mails.Items(0).Text
