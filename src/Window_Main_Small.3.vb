@@ -164,6 +164,7 @@ Partial Public Class Window_Main_Small
                 My.Computer.FileSystem.WriteAllText(Path_Mails, WebBrowser_Mailbox.DocumentText.Substring(InStr(WebBrowser_Mailbox.DocumentText, "boG2")), False)
             Catch ex As Exception
                 MsgBox("Schreiben der Mailbox Fehlgeschlagen. Stellen Sie sicher das sich diese Anwendung in einem Verzeichniss ausführen indem Sie schreibberechtigung haben." & Path_Contacts, , "")
+                Exit Sub
             End Try
         End If
         If WaitFor = "MailsRead" Then
