@@ -212,7 +212,6 @@ Partial Public Class Window_Main_Small
 
 #Region "Textformatierung"
     Private Sub btn_M_Fett_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_M_Fett.Click
-        Nachricht = tb_Nachricht.Text
         If tb_Nachricht.SelectedText = "" Then
             ' With nothing selected an empty tag pair is inserted at the caret for typing between.
             tb_Nachricht.SelectedText = "[b][/b]"
@@ -223,7 +222,6 @@ Partial Public Class Window_Main_Small
         tb_Nachricht.Focus()
     End Sub
     Private Sub btn_M_Unterstrichen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_M_Unterstrichen.Click
-        Nachricht = tb_Nachricht.Text
         If tb_Nachricht.SelectedText = "" Then
             tb_Nachricht.SelectedText = "[u][/u]"
         Else
@@ -233,7 +231,6 @@ Partial Public Class Window_Main_Small
         tb_Nachricht.Focus()
     End Sub
     Private Sub btn_M_Kursiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_M_Kursiv.Click
-        Nachricht = tb_Nachricht.Text
         If tb_Nachricht.SelectedText = "" Then
             tb_Nachricht.SelectedText = "[i][/i]"
         Else
@@ -243,7 +240,6 @@ Partial Public Class Window_Main_Small
         tb_Nachricht.Focus()
     End Sub
     Private Sub btn_M_Zitat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_M_Zitat.Click
-        Nachricht = tb_Nachricht.Text
         If tb_Nachricht.SelectedText = "" Then
             tb_Nachricht.SelectedText = "[quote][/quote]"
         Else
@@ -271,7 +267,6 @@ Partial Public Class Window_Main_Small
         Panel_Link.Show()
     End Sub
     Private Sub btn_M_List_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_M_List.Click
-        Nachricht = tb_Nachricht.Text
         If tb_Nachricht.SelectedText = "" Then
             tb_Nachricht.SelectedText = "[list][/list]"
         Else
@@ -281,7 +276,6 @@ Partial Public Class Window_Main_Small
         tb_Nachricht.Focus()
     End Sub
     Private Sub btn_M_Center_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_M_Center.Click
-        Nachricht = tb_Nachricht.Text
         If tb_Nachricht.SelectedText = "" Then
             tb_Nachricht.SelectedText = "[center][/center]"
         Else
