@@ -95,56 +95,56 @@ Partial Public Class Window_Main_Small
         ' Filters are chosen by exact caption text, so renaming a ComboBox entry disables its
         ' branch without any error.
         If ComboBox_Kontakte.Text = "Kontakte: Online" Then
-            Me.ListBox_Contacts2.Items.Clear()
+            Me.ListView_Contacts.Items.Clear()
             For Each Listbox_Contacts_OnlineItem In Listbox_Contacts_Online.Items
                 ' The second argument is the image key, so "On" and "Off" must exist in the
                 ' ListView's image list.
-                ListBox_Contacts2.Items.Add(Listbox_Contacts_OnlineItem, "On")
+                ListView_Contacts.Items.Add(Listbox_Contacts_OnlineItem, "On")
             Next
 
         ElseIf ComboBox_Kontakte.Text = "Kontakte: Offline" Then
-            Me.ListBox_Contacts2.Items.Clear()
+            Me.ListView_Contacts.Items.Clear()
             For Each Listbox_Contacts_OfflineItem In Listbox_Contacts_Offline.Items
-                ListBox_Contacts2.Items.Add(Listbox_Contacts_OfflineItem, "Off")
+                ListView_Contacts.Items.Add(Listbox_Contacts_OfflineItem, "Off")
             Next
         ElseIf ComboBox_Kontakte.Text = "Kontakte: Männlich" Then
-            Me.ListBox_Contacts2.Items.Clear()
+            Me.ListView_Contacts.Items.Clear()
             For Each Listbox_Contacts_MaleItem In Listbox_Contacts_Male.Items
                 ' Only the male, female and all lists carry no status, so membership in
                 ' Listbox_Contacts_Online decides the icon.
                 If Listbox_Contacts_Online.Items.Contains(Listbox_Contacts_MaleItem) Then
-                    ListBox_Contacts2.Items.Add(Listbox_Contacts_MaleItem, "On")
+                    ListView_Contacts.Items.Add(Listbox_Contacts_MaleItem, "On")
                 Else
-                    ListBox_Contacts2.Items.Add(Listbox_Contacts_MaleItem, "Off")
+                    ListView_Contacts.Items.Add(Listbox_Contacts_MaleItem, "Off")
                 End If
             Next
         ElseIf ComboBox_Kontakte.Text = "Kontakte: Weiblich" Then
-            Me.ListBox_Contacts2.Items.Clear()
+            Me.ListView_Contacts.Items.Clear()
             For Each Listbox_Contacts_FemaleItem In Listbox_Contacts_Female.Items
                 If Listbox_Contacts_Online.Items.Contains(Listbox_Contacts_FemaleItem) Then
-                    ListBox_Contacts2.Items.Add(Listbox_Contacts_FemaleItem, "On")
+                    ListView_Contacts.Items.Add(Listbox_Contacts_FemaleItem, "On")
                 Else
-                    ListBox_Contacts2.Items.Add(Listbox_Contacts_FemaleItem, "Off")
+                    ListView_Contacts.Items.Add(Listbox_Contacts_FemaleItem, "Off")
                 End If
             Next
         ElseIf ComboBox_Kontakte.Text = "Kontakte: Alle" Then
-            Me.ListBox_Contacts2.Items.Clear()
+            Me.ListView_Contacts.Items.Clear()
             For Each Listbox_Contacts_AllItem In Listbox_Contacts_All.Items
                 If Listbox_Contacts_Online.Items.Contains(Listbox_Contacts_AllItem) Then
-                    ListBox_Contacts2.Items.Add(Listbox_Contacts_AllItem, "On")
+                    ListView_Contacts.Items.Add(Listbox_Contacts_AllItem, "On")
                 Else
-                    ListBox_Contacts2.Items.Add(Listbox_Contacts_AllItem, "Off")
+                    ListView_Contacts.Items.Add(Listbox_Contacts_AllItem, "Off")
                 End If
             Next
         End If
     End Sub
 
-    Private Sub ListBox_Contacts2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_Contacts2.SelectedIndexChanged
+    Private Sub ListView_Contacts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView_Contacts.SelectedIndexChanged
         Try
-            Dim Listbox_Contacts2_Index As Integer = ListBox_Contacts2.SelectedItems.Item(0).Index
+            Dim Listbox_Contacts2_Index As Integer = ListView_Contacts.SelectedItems.Item(0).Index
             ' Mail_Username is shared with the mailbox list, so btn_M_NewMail pre-fills whichever
             ' contact or mail sender was picked last.
-            Mail_Username = ListBox_Contacts2.Items(Listbox_Contacts2_Index).Text
+            Mail_Username = ListView_Contacts.Items(Listbox_Contacts2_Index).Text
             ' Deselecting the open mail raises ListView_Mails_SelectedIndexChanged with an empty
             ' selection. When no mail is selected, SelectedItems(0) throws, and the inner Try
             ' swallows that.
@@ -337,7 +337,7 @@ Partial Public Class Window_Main_Small
         ListView_Mails.FocusedItem.Selected = True
     End Sub
 
-    Private Sub GelesenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GelesenToolStripMenuItem1.Click
+    Private Sub GelesenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GelesenToolStripMenuItem.Click
         If ListView_Mails.FocusedItem IsNot Nothing Then ListView_Mails.FocusedItem.ImageKey = "Grey"
     End Sub
 

@@ -79,7 +79,7 @@ Partial Class Window_Main_Small
         Me.Listbox_Contacts_Male = New System.Windows.Forms.ListBox
         Me.Listbox_Contacts_Female = New System.Windows.Forms.ListBox
         Me.Listbox_Contacts_All = New System.Windows.Forms.ListBox
-        Me.ListBox_Contacts2 = New System.Windows.Forms.ListView
+        Me.ListView_Contacts = New System.Windows.Forms.ListView
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader
         Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader
         Me.Panel_Settings = New System.Windows.Forms.Panel
@@ -118,8 +118,8 @@ Partial Class Window_Main_Small
         Me.AntwortenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.LesenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.MarkierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GelesenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.GelesenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.UngelesenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Timer_WaitMail = New System.Windows.Forms.Timer(Me.components)
         Me.Label_B_Mails = New System.Windows.Forms.Label
@@ -864,7 +864,7 @@ Partial Class Window_Main_Small
         Me.Panel_Contacts.Controls.Add(Me.Listbox_Contacts_Male)
         Me.Panel_Contacts.Controls.Add(Me.Listbox_Contacts_Female)
         Me.Panel_Contacts.Controls.Add(Me.Listbox_Contacts_All)
-        Me.Panel_Contacts.Controls.Add(Me.ListBox_Contacts2)
+        Me.Panel_Contacts.Controls.Add(Me.ListView_Contacts)
         Me.Panel_Contacts.Location = New System.Drawing.Point(568, 42)
         Me.Panel_Contacts.Name = "Panel_Contacts"
         Me.Panel_Contacts.Size = New System.Drawing.Size(176, 245)
@@ -927,20 +927,20 @@ Partial Class Window_Main_Small
         Me.Listbox_Contacts_All.TabIndex = 3
         Me.Listbox_Contacts_All.Visible = False
         '
-        'ListBox_Contacts2
+        'ListView_Contacts
         '
-        Me.ListBox_Contacts2.BackColor = System.Drawing.Color.Gainsboro
-        Me.ListBox_Contacts2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ListBox_Contacts2.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2})
-        Me.ListBox_Contacts2.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.None
-        Me.ListBox_Contacts2.Location = New System.Drawing.Point(0, 20)
-        Me.ListBox_Contacts2.MultiSelect = False
-        Me.ListBox_Contacts2.Name = "ListBox_Contacts2"
-        Me.ListBox_Contacts2.Size = New System.Drawing.Size(176, 226)
-        Me.ListBox_Contacts2.Sorting = System.Windows.Forms.SortOrder.Ascending
-        Me.ListBox_Contacts2.TabIndex = 0
-        Me.ListBox_Contacts2.UseCompatibleStateImageBehavior = False
-        Me.ListBox_Contacts2.View = System.Windows.Forms.View.SmallIcon
+        Me.ListView_Contacts.BackColor = System.Drawing.Color.Gainsboro
+        Me.ListView_Contacts.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ListView_Contacts.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2})
+        Me.ListView_Contacts.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.None
+        Me.ListView_Contacts.Location = New System.Drawing.Point(0, 20)
+        Me.ListView_Contacts.MultiSelect = False
+        Me.ListView_Contacts.Name = "ListView_Contacts"
+        Me.ListView_Contacts.Size = New System.Drawing.Size(176, 226)
+        Me.ListView_Contacts.Sorting = System.Windows.Forms.SortOrder.Ascending
+        Me.ListView_Contacts.TabIndex = 0
+        Me.ListView_Contacts.UseCompatibleStateImageBehavior = False
+        Me.ListView_Contacts.View = System.Windows.Forms.View.SmallIcon
         '
         'ColumnHeader1
         '
@@ -1277,7 +1277,7 @@ Partial Class Window_Main_Small
         '
         'ContextMenuStrip_Mail
         '
-        Me.ContextMenuStrip_Mail.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AntwortenToolStripMenuItem, Me.LesenToolStripMenuItem, Me.ToolStripSeparator1, Me.GelesenToolStripMenuItem})
+        Me.ContextMenuStrip_Mail.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AntwortenToolStripMenuItem, Me.LesenToolStripMenuItem, Me.ToolStripSeparator1, Me.MarkierenToolStripMenuItem})
         Me.ContextMenuStrip_Mail.Name = "ContextMenuStrip_Mail"
         Me.ContextMenuStrip_Mail.Size = New System.Drawing.Size(181, 76)
         '
@@ -1298,18 +1298,18 @@ Partial Class Window_Main_Small
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(177, 6)
         '
+        'MarkierenToolStripMenuItem
+        '
+        Me.MarkierenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GelesenToolStripMenuItem, Me.UngelesenToolStripMenuItem})
+        Me.MarkierenToolStripMenuItem.Name = "MarkierenToolStripMenuItem"
+        Me.MarkierenToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.MarkierenToolStripMenuItem.Text = "Markieren"
+        '
         'GelesenToolStripMenuItem
         '
-        Me.GelesenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GelesenToolStripMenuItem1, Me.UngelesenToolStripMenuItem})
         Me.GelesenToolStripMenuItem.Name = "GelesenToolStripMenuItem"
-        Me.GelesenToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
-        Me.GelesenToolStripMenuItem.Text = "Markieren"
-        '
-        'GelesenToolStripMenuItem1
-        '
-        Me.GelesenToolStripMenuItem1.Name = "GelesenToolStripMenuItem1"
-        Me.GelesenToolStripMenuItem1.Size = New System.Drawing.Size(129, 22)
-        Me.GelesenToolStripMenuItem1.Text = "Gelesen"
+        Me.GelesenToolStripMenuItem.Size = New System.Drawing.Size(129, 22)
+        Me.GelesenToolStripMenuItem.Text = "Gelesen"
         '
         'UngelesenToolStripMenuItem
         '

@@ -58,7 +58,7 @@ Partial Class Window_Main_Small
     Friend WithEvents Listbox_Contacts_Male As System.Windows.Forms.ListBox
     Friend WithEvents Listbox_Contacts_Female As System.Windows.Forms.ListBox
     Friend WithEvents Listbox_Contacts_All As System.Windows.Forms.ListBox
-    Friend WithEvents ListBox_Contacts2 As System.Windows.Forms.ListView
+    Friend WithEvents ListView_Contacts As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents Panel_Settings As System.Windows.Forms.Panel

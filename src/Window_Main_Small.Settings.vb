@@ -88,7 +88,7 @@ Partial Public Class Window_Main_Small
 		' lists.
 		ImageList1.Images.Add("Off", My.Resources.Mac_Control_Schwarz)
 		ImageList1.Images.Add("Grey", My.Resources.Mac_Control_Schwarz)
-		ListBox_Contacts2.SmallImageList = ImageList1
+		ListView_Contacts.SmallImageList = ImageList1
 		ListView_Mails.SmallImageList = ImageList1
 
 

@@ -170,7 +170,7 @@ Partial Public Class Window_Main_Small
         If WaitFor = "MailsRead" Then
             ListView_Mails.Items.Clear()
             Dim MailsReader As New System.IO.StreamReader(Path_Mails)
-            Dim Folgemail As Boolean
+            Dim Ungelesen As Boolean
             Try
                 Do While MailsReader.EndOfStream = False
                     Mail_Cur = MailsReader.ReadLine
@@ -178,9 +178,9 @@ Partial Public Class Window_Main_Small
                     If Mail_Cur.Contains("/mailbox/mail/") = True Then
                         Mail_ID = Mail_Cur.Substring(InStr(Mail_Cur, "/mailbox/mail/") + 13).Remove(8)
                         If Mail_Cur.Contains("fwB") = True Then
-                            Folgemail = True
+                            Ungelesen = True
                         Else
-                            Folgemail = False
+                            Ungelesen = False
                         End If
                     End If
                     If Mail_Cur.Contains("/user/") = True Then
@@ -189,7 +189,7 @@ Partial Public Class Window_Main_Small
                     End If
                     If Mail_Cur.Contains(" - ") = True Then
                         Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, " - ") - 9)
-                        If Folgemail = True Then
+                        If Ungelesen = True Then
                             ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "On").SubItems.Add(Mail_Time)
                         Else
                             ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "Off").SubItems.Add(Mail_Time)
@@ -198,7 +198,7 @@ Partial Public Class Window_Main_Small
                         If Mail_Cur.Contains("class=" & Chr(34) & "ts") = True Then
                             Mail_Time = Mail_Cur.Substring(InStr(Mail_Cur, "class=" & Chr(34) & "ts") + 11)
                             Mail_Time = Mail_Time.Remove(InStr(Mail_Time, "</span>") - 1)
-                            If Folgemail = True Then
+                            If Ungelesen = True Then
                                 ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "On").SubItems.Add(Mail_Time)
                             Else
                                 ListView_Mails.Items.Insert(ListView_Mails.Items.Count, Mail_ID, Mail_Username, "Off").SubItems.Add(Mail_Time)
@@ -238,11 +238,11 @@ Partial Public Class Window_Main_Small
         Dim Source As String = WebBrowser_Back.DocumentText
         User_Grade = ReadValue(Source, "class=" & Chr(34) & "grade" & Chr(34) & ">", "</span>")
         User_Friends = ReadValue(Source, "class=" & Chr(34) & "friends" & Chr(34) & ">", "</span>")
-        User_Cur = ReadValue(Source, "class=" & Chr(34) & "online" & Chr(34) & ">", "</span>")
+        User_Online = ReadValue(Source, "class=" & Chr(34) & "online" & Chr(34) & ">", "</span>")
         User_PicUrl = ReadValue(Source, "class=" & Chr(34) & "pic" & Chr(34) & " src=" & Chr(34), Chr(34))
         Label_Rang.Text = "Rang: " & User_Grade
         Label_Friends.Text = "Freunde: " & User_Friends
-        Label_Online.Text = "Online: " & User_Cur
+        Label_Online.Text = "Online: " & User_Online
         Try
             Img_Userpicture.Load(User_PicUrl)
             Label_Profilbild.Hide()

@@ -57,8 +57,8 @@ Partial Public Class Window_Main_Small
     Friend WithEvents AntwortenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LesenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MarkierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GelesenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GelesenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UngelesenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer_WaitMail As System.Windows.Forms.Timer
     Friend WithEvents btn_Refresh As System.Windows.Forms.PictureBox
@@ -108,7 +108,7 @@ Partial Public Class Window_Main_Small
     ''' These addresses use plain http. The user and contacts URLs contain the literal segment
     ''' BENUTZERNAME, so code that reads them unchanged gets that text, not the signed-in name.
     ''' </summary>
-    Dim URl_Mailbox As String = "http://m.jappy.de/mailbox"
+    Dim URL_Mailbox As String = "http://m.jappy.de/mailbox"
     Dim URL_User As String = "http://m.jappy.de/user/BENUTZERNAME"
     Dim URL_Contacts As String = "http://m.jappy.de/user/BENUTZERNAME/friends"
     Dim URL_CheckUser As String = "http://userpages.example/html/trayuser.html"
@@ -131,7 +131,7 @@ Partial Public Class Window_Main_Small
     Dim Insert As String
     Dim Start As String
 
-    Dim User_Cur As String
+    Dim User_Online As String
     Dim User_PicUrl As String
     Dim User_Friends As String
     Dim User_Grade As String

@@ -67,7 +67,7 @@ Public Class MailTests
         Main.ListView_Mails.Items(1).Focused = True
         Main.UngelesenToolStripMenuItem.PerformClick()
         Assert.That(Main.ListView_Mails.Items(1).ImageKey, [Is].EqualTo("On"))
-        Main.GelesenToolStripMenuItem1.PerformClick()
+        Main.GelesenToolStripMenuItem.PerformClick()
         Assert.That(Main.ListView_Mails.Items(1).ImageKey, [Is].EqualTo("Grey"))
         Main.AntwortenToolStripMenuItem.PerformClick()
         Assert.That(Main.cb_Empfänger.Text, [Is].EqualTo("clara"))

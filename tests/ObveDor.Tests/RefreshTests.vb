@@ -12,10 +12,10 @@ Public Class RefreshTests
         Assert.That(Main.Panel_Contacts.Visible, [Is].True)
         For Each Filter As String() In {New String() {"Kontakte: Online", "ben On"}, New String() {"Kontakte: Offline", "clara Off,dirk Off"}, New String() {"Kontakte: Männlich", "ben On,dirk Off"}, New String() {"Kontakte: Weiblich", "clara Off"}, New String() {"Kontakte: Alle", "ben On,clara Off,dirk Off"}}
             Main.ComboBox_Kontakte.SelectedItem = Filter(0)
-            Dim Shown = Main.ListBox_Contacts2.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.ImageKey).OrderBy(Function(t) t)
+            Dim Shown = Main.ListView_Contacts.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.ImageKey).OrderBy(Function(t) t)
             Assert.That(String.Join(",", Shown), [Is].EqualTo(Filter(1)), Filter(0))
         Next
-        Main.ListBox_Contacts2.Items(2).Selected = True
+        Main.ListView_Contacts.Items(2).Selected = True
         Assert.That(Main.cb_Empfänger.Text, [Is].EqualTo("dirk"))
         Assert.That(Main.Panel_NewMail.Visible, [Is].True)
     End Sub
