@@ -141,10 +141,9 @@ Partial Public Class Window_Main_Small
 
     Private Sub ListView_Contacts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView_Contacts.SelectedIndexChanged
         Try
-            Dim Listbox_Contacts2_Index As Integer = ListView_Contacts.SelectedItems.Item(0).Index
             ' Mail_Username is shared with the mailbox list, so btn_M_NewMail pre-fills whichever
             ' contact or mail sender was picked last.
-            Mail_Username = ListView_Contacts.Items(Listbox_Contacts2_Index).Text
+            Mail_Username = ListView_Contacts.SelectedItems.Item(0).Text
             ' Deselecting the open mail raises ListView_Mails_SelectedIndexChanged with an empty
             ' selection. When no mail is selected, SelectedItems(0) throws, and the inner Try
             ' swallows that.
@@ -306,10 +305,9 @@ Partial Public Class Window_Main_Small
         Try
             ' SelectedIndexChanged also fires when the selection is cleared; Item(0) then throws
             ' and the Catch below leaves everything as it was.
-            Dim SelectedItem As Integer = ListView_Mails.SelectedItems.Item(0).Index
-            Mail_ID = ListView_Mails.Items(SelectedItem).Name
-            Mail_Username = ListView_Mails.Items(SelectedItem).Text
-            Mail_Time = ListView_Mails.Items(SelectedItem).SubItems.Item(1).Text
+            Mail_ID = ListView_Mails.SelectedItems.Item(0).Name
+            Mail_Username = ListView_Mails.SelectedItems.Item(0).Text
+            Mail_Time = ListView_Mails.SelectedItems.Item(0).SubItems.Item(1).Text
 
             ' Entries without a Name key carry no mail id, so nothing is loaded for them.
             If Mail_ID = "" Then Exit Sub

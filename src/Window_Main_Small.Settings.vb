@@ -65,12 +65,12 @@ Partial Public Class Window_Main_Small
 
 		Else
 			' Stored opacity values are in tenths, so 7 becomes an opacity of 0.7.
-			Opacity = CDbl(My.Settings.Dekkraft_A) / 10
+			Opacity = My.Settings.Dekkraft_A / 10
 			' Setting a TrackBar value outside its Minimum and Maximum throws, so the stored
 			' values must stay within the trackbar ranges.
-			TrackBar_Deckkraft_Aktiv.Value = CInt(My.Settings.Dekkraft_A)
-			TrackBar_Deckkraft_Inaktiv.Value = CInt(My.Settings.Dekkraft_I)
-			TrackBar_Deckkraft_Minimiert.Value = CInt(My.Settings.Dekkraft_M)
+			TrackBar_Deckkraft_Aktiv.Value = My.Settings.Dekkraft_A
+			TrackBar_Deckkraft_Inaktiv.Value = My.Settings.Dekkraft_I
+			TrackBar_Deckkraft_Minimiert.Value = My.Settings.Dekkraft_M
 		End If
 
 		' The same range rule applies here. A stored refresh rate outside the trackbar range

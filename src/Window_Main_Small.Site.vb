@@ -65,7 +65,7 @@ Partial Public Class Window_Main_Small
             If Position_New.X < 20 Then
                 Position_New.X = 0
             End If
-            Me.Location = New Point(CType(Position_New, Size))
+            Me.Location = Position_New
         End If
     End Sub
 
@@ -146,7 +146,7 @@ Partial Public Class Window_Main_Small
             If InStr(Mail_Message, My.Resources.MessageStart) = 0 Then
                 WebBrowser_ActiveMail.DocumentText = "<i>Nachricht nicht gefunden</i>"
             Else
-                Mail_Message = WebBrowser_Mailbox.DocumentText.Substring(InStr(Mail_Message, "message") + 8)
+                Mail_Message = Mail_Message.Substring(InStr(Mail_Message, "message") + 8)
                 Mail_Message = Mail_Message.Remove(InStr(Mail_Message, "</big>") - 1).Replace("<big>", "")
                 WebBrowser_ActiveMail.DocumentText = My.Resources.StartHTML & "<i>" & Mail_Username & "<br />schrieb " & Mail_Time & ":</i><br /><br />" & Mail_Message & My.Resources.EndHTML
             End If
@@ -174,7 +174,6 @@ Partial Public Class Window_Main_Small
             Try
                 Do While MailsReader.EndOfStream = False
                     Mail_Cur = MailsReader.ReadLine
-                    Line_Cur = Mail_Cur
                     If Mail_Cur.Contains("/mailbox/mail/") = True Then
                         Mail_ID = Mail_Cur.Substring(InStr(Mail_Cur, "/mailbox/mail/") + 13).Remove(8)
                         If Mail_Cur.Contains("fwB") = True Then
