@@ -131,13 +131,13 @@ Partial Public Class Window_Main_Small
             ListView_Mails.SelectedItems(0).Selected = False
         Catch ex As Exception
         End Try
-        WebBrowser_Mailbox.Navigate("http://m.jappy.de/mailbox/mail/" & Mail_ID)
+        WebBrowser_Mailbox.Navigate(URL_Mailbox & "/mail/" & Mail_ID)
         WaitGetMail()
     End Sub
 
     Private Sub GetMailBox()
         WaitFor = "Mails"
-        WebBrowser_Mailbox.Navigate("http://m.jappy.de/mailbox")
+        WebBrowser_Mailbox.Navigate(URL_Mailbox)
     End Sub
 
     Private Sub ReadMail()
