@@ -351,8 +351,6 @@ Partial Public Class Window_Main_Small
     End Sub
 
     Private Sub TrackBar_Deckkraft_Aktiv_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_Deckkraft_Aktiv.Scroll
-        ' Value is an Integer but "/" is floating division in VB, so a trackbar value of 7 gives
-        ' an opacity of 0.7 rather than 0.
         Me.Opacity = TrackBar_Deckkraft_Aktiv.Value / 10
     End Sub
 

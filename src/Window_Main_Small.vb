@@ -5,12 +5,7 @@ Partial Public Class Window_Main_Small
     'Form überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Try/Finally makes sure the base Form is still disposed, and its window handle released,
-        ' even when disposing the component container throws.
         Try
-            ' When disposing is False the call comes from finalization, where other managed
-            ' objects must not be touched. components stays Nothing when the designer created no
-            ' container-hosted component, so the check avoids a null call.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
@@ -76,11 +71,6 @@ Partial Public Class Window_Main_Small
     Friend WithEvents Label_B_Mails As System.Windows.Forms.Label
     Friend WithEvents Label_B_Contacts As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' Fields declared with Dim at class level are Private. Their initializers run after the base
-    ''' constructor and before the body of New, so these values are already set when
-    ''' InitializeComponent runs.
-    ''' </summary>
     Dim RalrevioID As String = "ID-APPLICATION-MAILANYWHERE"
     Dim CursorInForm As System.Drawing.Point
     Dim Position_New As System.Drawing.Point
@@ -88,20 +78,11 @@ Partial Public Class Window_Main_Small
     Dim Mausposition_New As Point
     Dim AllowMove As Boolean
     Dim AllowToggle As Boolean
-    ''' <summary>
-    ''' The window starts out assuming a connection exists and nobody is signed in. Code that tests
-    ''' LogedIn sees False until it is explicitly set.
-    ''' </summary>
     Dim ConnectionAvailable As Boolean = True
     Dim LogedIn As Boolean = False
     Dim ToggleIn As Boolean = True
     Dim WaitFor As String
 
-    ''' <summary>
-    ''' String fields without an initializer are Nothing, not empty, until assigned. Comparing them
-    ''' with = treats Nothing like an empty string, but calling a member such as Length on them
-    ''' throws.
-    ''' </summary>
     Dim Username As String
     Dim Password As String
     ''' <summary>
@@ -141,11 +122,6 @@ Partial Public Class Window_Main_Small
     Dim Mail_Message As String
     Dim Mail_Time As String
 
-    ''' <summary>
-    ''' Integer and Long fields without an initializer start at 0. Counter, MinutesAfk and
-    ''' OnlineSince therefore begin at zero, the same as RefreshDelay_Cur, while RefreshDelay_Max
-    ''' starts at 60 and Refreshed at 600.
-    ''' </summary>
     Dim Counter As Integer
     Dim RefreshDelay_Cur As Integer = 0
     Dim RefreshDelay_Max As Integer = 60
@@ -153,10 +129,6 @@ Partial Public Class Window_Main_Small
     Dim Refreshed As Integer = 600
     Dim OnlineSince As Integer
 
-    ''' <summary>
-    ''' InitializeComponent creates every control declared above. Until it returns, those fields are
-    ''' Nothing, so nothing that touches a control may run before it in the constructor.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
